@@ -1,0 +1,3 @@
+Public Class AllTags
+
+End Class
