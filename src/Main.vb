@@ -307,7 +307,7 @@ Public Class Main
             Case "self-contained content (5)"
                 TextBox1.Text = "<figure></figure>"
             Case "sound content (5)"
-                TextBox1.Text = "<cite></cite>"
+                TextBox1.Text = "<audio></audio>"
             Case "multiple media resources for media elements (5)"
                 TextBox1.Text = "<source></source>"
             Case "text tracks for media elements (5)"
@@ -365,11 +365,11 @@ Public Class Main
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The snippet is inserted through the clipboard so that Paste puts it at the caret and
         ' replaces any selection. Only the previous clipboard text is saved and put back
-        ' afterwards.
+        ' afterwards; a clipboard that held no text is left empty.
         Dim zw As String = My.Computer.Clipboard.GetText()
         My.Computer.Clipboard.SetText(TextBox1.Text)
         RichTextBox1.Paste()
-        My.Computer.Clipboard.SetText(zw)
+        If zw = "" Then My.Computer.Clipboard.Clear() Else My.Computer.Clipboard.SetText(zw)
 
     End Sub
     ''' <summary>
