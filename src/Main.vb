@@ -526,7 +526,9 @@ Public Class Main
     Private Sub FontToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FontToolStripMenuItem.Click
 
         ' The dialog result is not checked. On Cancel, FontDialog1.Font keeps its last value and
-        ' is applied again.
+        ' is applied again. Under Mono the dialog disposes the font it handed out when it is shown
+        ' again; setting the font gives the dialog a copy of its own, so the controls keep theirs.
+        FontDialog1.Font = FontDialog1.Font
         FontDialog1.ShowDialog()
         ListBox2.Font = FontDialog1.Font
         ListBox3.Font = FontDialog1.Font
@@ -548,6 +550,7 @@ Public Class Main
     ''' Same as FontToolStripMenuItem_Click, but leaves MenuStrip1 and ToolStrip1 unchanged.
     ''' </summary>
     Private Sub TagFontToolStripMenuItem_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TagFontToolStripMenuItem.Click
+        FontDialog1.Font = FontDialog1.Font
         FontDialog1.ShowDialog()
         ListBox2.Font = FontDialog1.Font
         ListBox3.Font = FontDialog1.Font
@@ -590,6 +593,7 @@ Public Class Main
     ''' Changes only the editor font. Printing reuses its Size but not its family.
     ''' </summary>
     Private Sub SchriftToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SchriftToolStripMenuItem.Click
+        FontDialog1.Font = FontDialog1.Font
         FontDialog1.ShowDialog()
         RichTextBox1.Font = FontDialog1.Font
     End Sub
