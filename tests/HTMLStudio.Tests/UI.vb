@@ -2,9 +2,9 @@ Imports System.Runtime.ExceptionServices
 
 ''' <summary>
 ''' Runs a test as the program's UI thread and answers the modal dialogs that it opens, as a user
-''' would: each answer is typed into the dialog's text or file name box (Nothing types nothing),
-''' then its OK, Save or Open button is clicked. A dialog that no answer is left for is cancelled,
-''' so that no test hangs on it.
+''' would: each answer is chosen from the dialog's list that holds it (a font size) or else typed
+''' into its text or file name box (Nothing types nothing), then its OK, Save or Open button is
+''' clicked. A dialog that no answer is left for is cancelled, so that no test hangs on it.
 ''' </summary>
 Friend Class UI
     Private ReadOnly answers As New Queue(Of String)
@@ -44,34 +44,40 @@ Friend Class UI
         Ticker.Start()
     End Sub
 
-    Public Sub Answer(ByVal ParamArray texts() As String)
-        For Each reply As String In texts
-            answers.Enqueue(reply)
-        Next
+    Public Sub Answer(ByVal text As String)
+        answers.Enqueue(text)
     End Sub
 
     ''' <summary>Starts the program as its Sub Main does, answering the dialogs on the way.</summary>
     Public Function Start(ByVal ParamArray texts() As String) As Main
-        Answer(texts)
+        For Each text As String In texts
+            Answer(text)
+        Next
         HTML_Studio.My.MyProject.Forms.Main.Show()
         Application.DoEvents()
         Return HTML_Studio.My.MyProject.Forms.Main
     End Function
 
     Private Sub Ticker_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Ticker.Tick
-        For Each form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso seen.Add(f)).ToList()
+        For Each form In Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso Not f.InvokeRequired AndAlso seen.Add(f)).ToList()
             Dialogs.Add(form.Text)
+            ' A dialog component shows the same form each time: once hidden, it counts as new.
+            AddHandler form.VisibleChanged, Sub() seen.Remove(form)
             If answers.Count = 0 Then
                 form.DialogResult = DialogResult.Cancel
                 Continue For
             End If
             Dim text = answers.Dequeue()
-            If text IsNot Nothing Then
+            Dim list = form.Controls.OfType(Of ListBox)().FirstOrDefault(Function(l) l.Items.Contains(text))
+            If list IsNot Nothing Then
+                list.SelectedItem = text
+            ElseIf text IsNot Nothing Then
                 Dim box As Control = form.Controls.OfType(Of TextBox)().FirstOrDefault()
                 If box Is Nothing Then box = form.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                 box.Text = text
             End If
-            form.Controls.OfType(Of Button)().First(Function(b) b.Visible AndAlso {"OK", "Save", "Open"}.Contains(b.Text)).PerformClick()
+            Dim ok = form.Controls.OfType(Of Button)().FirstOrDefault(Function(b) b.Visible AndAlso {"OK", "Save", "Open"}.Contains(b.Text))
+            If ok Is Nothing Then form.DialogResult = DialogResult.Cancel Else ok.PerformClick()
         Next
     End Sub
 End Class
