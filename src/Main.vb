@@ -393,7 +393,7 @@ Public Class Main
         FileDialog1.FileName = "index"
         FileDialog1.Filter = "HTML WebSite |*.html |PHP WebSite |*.php"
         FileDialog1.Title = "Save a HTML Studio WebSite"
-        ' Cancel leaves without writing. Write errors below are caught and not reported.
+        ' Cancel leaves without writing. Write errors below are caught and shown.
         If FileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
 
 
@@ -404,7 +404,7 @@ Public Class Main
             MyWriter.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -515,7 +515,7 @@ Public Class Main
             MyWriter.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -585,7 +585,7 @@ Public Class Main
             MyWriter.Close()
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 

@@ -5,6 +5,8 @@
 Public Class MainTests
     Private Shared ReadOnly Preview As String = Application.StartupPath & "preview.html"
     Private Shared ReadOnly folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+    ''' <summary>A file name in a folder that does not exist, so no file can be written there.</summary>
+    Private Shared ReadOnly Unwritable As String = Path.Combine(folder, "missing", "file.txt")
 
     ''' <summary>Clicks the item of a tag list and gives back what lands in the tag box.</summary>
     Private Shared Function Pick(ByVal main As Main, ByVal list As ListBox, ByVal item As String) As String
@@ -166,6 +168,10 @@ Public Class MainTests
                    ui.Answer(Path.Combine(folder, "copy.hppsf"))
                    main.SaveProjectAsToolStripMenuItem.PerformClick()
                    Assert.Equal("<p>as</p>", File.ReadAllText(Path.Combine(folder, "copy.hppsf")))
+                   Dim saved = ui.Dialogs.Count
+                   ui.Answer(Unwritable)
+                   main.SaveProjectAsToolStripMenuItem.PerformClick()
+                   Assert.Equal({"Save a HTML Studio Project", ""}, ui.Dialogs.Skip(saved))
                End Sub)
     End Sub
 
@@ -181,6 +187,10 @@ Public Class MainTests
                    ui.Answer(Path.Combine(folder, "page.html"))
                    main.SAveWebPage.PerformClick()
                    Assert.Equal("<p>page</p>", File.ReadAllText(Path.Combine(folder, "page.html")))
+                   Dim saved = ui.Dialogs.Count
+                   ui.Answer(Unwritable)
+                   main.SAveWebPage.PerformClick()
+                   Assert.Equal({"Save a HTML Studio WebSite", ""}, ui.Dialogs.Skip(saved))
                End Sub)
     End Sub
 
@@ -266,6 +276,10 @@ Public Class MainTests
                    ui.Answer(Path.Combine(folder, "code"))
                    main.ExportToolStripMenuItem.PerformClick()
                    Assert.Equal("<p>exported</p>", File.ReadAllText(Path.Combine(folder, "code.txt")))
+                   Dim exported = ui.Dialogs.Count
+                   ui.Answer(Unwritable)
+                   main.ExportToolStripMenuItem.PerformClick()
+                   Assert.Equal({"Save As", ""}, ui.Dialogs.Skip(exported))
                End Sub)
     End Sub
 End Class
