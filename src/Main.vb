@@ -365,7 +365,8 @@ Public Class Main
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The snippet is inserted through the clipboard so that Paste puts it at the caret and
         ' replaces any selection. Only the previous clipboard text is saved and put back
-        ' afterwards; a clipboard that held no text is left empty.
+        ' afterwards; a clipboard that held no text is left empty. An empty tag box inserts nothing.
+        If TextBox1.Text = "" Then Exit Sub
         Dim zw As String = My.Computer.Clipboard.GetText()
         My.Computer.Clipboard.SetText(TextBox1.Text)
         RichTextBox1.Paste()

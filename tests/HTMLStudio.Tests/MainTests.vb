@@ -106,6 +106,10 @@ Public Class MainTests
                    main.Button1.PerformClick()
                    Assert.Equal("<p><b></b><b></b></p>", main.RichTextBox1.Text)
                    Assert.False(Clipboard.ContainsText())
+
+                   Pick(main, main.ListBox5, "------")
+                   main.Button1.PerformClick()
+                   Assert.Equal("<p><b></b><b></b></p>", main.RichTextBox1.Text)
                End Sub)
     End Sub
 
