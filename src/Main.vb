@@ -602,7 +602,9 @@ Public Class Main
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         ' Draws the whole text once at (12, 12), in Segoe UI at the editor's font size.
         ' HasMorePages stays False, so one page is printed.
-        e.Graphics.DrawString(RichTextBox1.Text, New Font("Segoe UI", RichTextBox1.Font.Size, FontStyle.Regular), Brushes.Black, 12, 12)
+        Using PrintFont As New Font("Segoe UI", RichTextBox1.Font.Size, FontStyle.Regular)
+            e.Graphics.DrawString(RichTextBox1.Text, PrintFont, Brushes.Black, 12, 12)
+        End Using
     End Sub
 
 
