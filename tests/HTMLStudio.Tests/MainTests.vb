@@ -8,6 +8,14 @@ Public Class MainTests
     ''' <summary>A file name in a folder that does not exist, so no file can be written there.</summary>
     Private Shared ReadOnly Unwritable As String = Path.Combine(folder, "missing", "file.txt")
 
+    ''' <summary>Clicks a save item, answers its dialog with Unwritable and gives back the titles of the dialogs that opened.</summary>
+    Private Shared Function SaveToUnwritable(ByVal ui As UI, ByVal item As ToolStripItem) As String()
+        Dim before = ui.Dialogs.Count
+        ui.Answer(Unwritable)
+        item.PerformClick()
+        Return ui.Dialogs.Skip(before).ToArray()
+    End Function
+
     ''' <summary>Clicks the item of a tag list and gives back what lands in the tag box.</summary>
     Private Shared Function Pick(ByVal main As Main, ByVal list As ListBox, ByVal item As String) As String
         list.SelectedItem = item
@@ -172,10 +180,7 @@ Public Class MainTests
                    ui.Answer(Path.Combine(folder, "copy.hppsf"))
                    main.SaveProjectAsToolStripMenuItem.PerformClick()
                    Assert.Equal("<p>as</p>", File.ReadAllText(Path.Combine(folder, "copy.hppsf")))
-                   Dim saved = ui.Dialogs.Count
-                   ui.Answer(Unwritable)
-                   main.SaveProjectAsToolStripMenuItem.PerformClick()
-                   Assert.Equal({"Save a HTML Studio Project", ""}, ui.Dialogs.Skip(saved))
+                   Assert.Equal({"Save a HTML Studio Project", ""}, SaveToUnwritable(ui, main.SaveProjectAsToolStripMenuItem))
                End Sub)
     End Sub
 
@@ -191,10 +196,7 @@ Public Class MainTests
                    ui.Answer(Path.Combine(folder, "page.html"))
                    main.SAveWebPage.PerformClick()
                    Assert.Equal("<p>page</p>", File.ReadAllText(Path.Combine(folder, "page.html")))
-                   Dim saved = ui.Dialogs.Count
-                   ui.Answer(Unwritable)
-                   main.SAveWebPage.PerformClick()
-                   Assert.Equal({"Save a HTML Studio WebSite", ""}, ui.Dialogs.Skip(saved))
+                   Assert.Equal({"Save a HTML Studio WebSite", ""}, SaveToUnwritable(ui, main.SAveWebPage))
                End Sub)
     End Sub
 
@@ -280,10 +282,7 @@ Public Class MainTests
                    ui.Answer(Path.Combine(folder, "code"))
                    main.ExportToolStripMenuItem.PerformClick()
                    Assert.Equal("<p>exported</p>", File.ReadAllText(Path.Combine(folder, "code.txt")))
-                   Dim exported = ui.Dialogs.Count
-                   ui.Answer(Unwritable)
-                   main.ExportToolStripMenuItem.PerformClick()
-                   Assert.Equal({"Save As", ""}, ui.Dialogs.Skip(exported))
+                   Assert.Equal({"Save As", ""}, SaveToUnwritable(ui, main.ExportToolStripMenuItem))
                End Sub)
     End Sub
 End Class
