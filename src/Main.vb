@@ -4,10 +4,9 @@ Imports System.Text
 Public Class Main
     Private Projecktname As String
     ''' <summary>
-    ''' This is a folder path ending in a backslash, not a file name. Callers append the project
-    ''' name and ".hppsf".
+    ''' The WebSites folder, ending in a backslash. Callers append the project name and ".hppsf".
     ''' </summary>
-    Private FileName As String = Application.StartupPath() & "\WebSites\"
+    Private ProjectFolder As String = Application.StartupPath() & "\WebSites\"
     Private Sub AlleTagsAnzeigenToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         AllTags.Show()
     End Sub
@@ -374,15 +373,15 @@ Public Class Main
 
     End Sub
     ''' <summary>
-    ''' Saves with no dialog, to FileName plus Projecktname. The file is overwritten each time.
+    ''' Saves with no dialog, to ProjectFolder plus Projecktname. The file is overwritten each time.
     ''' </summary>
     Sub ProjecktSpeichern()
         Try
 
-            Dim MyWriter As New StreamWriter(FileName & Projecktname & ".hppsf")
+            Dim MyWriter As New StreamWriter(ProjectFolder & Projecktname & ".hppsf")
             MyWriter.Write(RichTextBox1.Text)
             MyWriter.Close()
-            MessageBox.Show("Project " + Projecktname + " is Saved at " & FileName)
+            MessageBox.Show("Project " + Projecktname + " is Saved at " & ProjectFolder)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -425,10 +424,10 @@ Public Class Main
         End If
         Try
 
-            Dim MyWriter As New StreamWriter(FileName & Projecktname & ".hppsf")
+            Dim MyWriter As New StreamWriter(ProjectFolder & Projecktname & ".hppsf")
             MyWriter.Write(RichTextBox1.Text)
             MyWriter.Close()
-            MessageBox.Show("Project " & Projecktname & " is Createt at " & FileName & Projecktname)
+            MessageBox.Show("Project " & Projecktname & " is Createt at " & ProjectFolder & Projecktname)
         Catch ex As Exception
             MessageBox.Show(ex.Message)
         End Try
@@ -568,7 +567,7 @@ Public Class Main
     End Sub
 
     ''' <summary>
-    ''' Writes to the chosen path only. Projecktname and FileName stay unchanged, so Save Project
+    ''' Writes to the chosen path only. Projecktname and ProjectFolder stay unchanged, so Save Project
     ''' still targets the startup file.
     ''' </summary>
     Private Sub SaveProjectAsToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveProjectAsToolStripMenuItem.Click
