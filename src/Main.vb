@@ -444,10 +444,10 @@ Public Class Main
     ''' and StartandSave writes into it.
     ''' </summary>
     Private Sub Main_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        If Directory.Exists(Application.StartupPath() & "\WebSites\") = True Then
+        If Directory.Exists(ProjectFolder) = True Then
             StartandSave()
         Else
-            My.Computer.FileSystem.CreateDirectory(Application.StartupPath() & "\WebSites\")
+            My.Computer.FileSystem.CreateDirectory(ProjectFolder)
             StartandSave()
 
 
