@@ -12,10 +12,10 @@ Public Class Main
     End Sub
     Private Sub ToolStripButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The same clipboard round trip as in Button1_Click_1, here with a fixed heading snippet.
-        Dim zw As String = My.Computer.Clipboard.GetText()
+        Dim ClipboardText As String = My.Computer.Clipboard.GetText()
         My.Computer.Clipboard.SetText("<h2>Title</h2>")
         RichTextBox1.Paste()
-        My.Computer.Clipboard.SetText(zw)
+        My.Computer.Clipboard.SetText(ClipboardText)
 
     End Sub
 
@@ -104,10 +104,10 @@ Public Class Main
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Dim zw As String = My.Computer.Clipboard.GetText()
+        Dim ClipboardText As String = My.Computer.Clipboard.GetText()
         My.Computer.Clipboard.SetText(TextBox1.Text)
         RichTextBox1.Paste()
-        My.Computer.Clipboard.SetText(zw)
+        My.Computer.Clipboard.SetText(ClipboardText)
     End Sub
 
     ''' <summary>
@@ -366,10 +366,10 @@ Public Class Main
         ' replaces any selection. Only the previous clipboard text is saved and put back
         ' afterwards; a clipboard that held no text is left empty. An empty tag box inserts nothing.
         If TextBox1.Text = "" Then Exit Sub
-        Dim zw As String = My.Computer.Clipboard.GetText()
+        Dim ClipboardText As String = My.Computer.Clipboard.GetText()
         My.Computer.Clipboard.SetText(TextBox1.Text)
         RichTextBox1.Paste()
-        If zw = "" Then My.Computer.Clipboard.Clear() Else My.Computer.Clipboard.SetText(zw)
+        If ClipboardText = "" Then My.Computer.Clipboard.Clear() Else My.Computer.Clipboard.SetText(ClipboardText)
 
     End Sub
     ''' <summary>
