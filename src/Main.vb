@@ -330,7 +330,7 @@ Public Class Main
 
     End Sub
 
-    Private Sub ToolStripButton1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Debuggen.Click
+    Private Sub Debuggen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Debuggen.Click
         PPRDebugger()
     End Sub
 
