@@ -470,7 +470,7 @@ Public Class Main
         Dim info As Byte() = New UTF8Encoding(True).GetBytes(RichTextBox1.Text)
         MyFile.Write(info, 0, info.Length)
         MyFile.Close()
-        WebBrowser1.Navigate((Application.StartupPath() & "preview.html"))
+        WebBrowser1.Navigate(FilePath)
 
     End Sub
     ''' <summary>
